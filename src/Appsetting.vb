@@ -1,4 +1,4 @@
-Module Appsetting
+Public Module Appsetting
     'for demo version
     Public Const DEMO As Boolean = False
 
