@@ -61,10 +61,7 @@ Public Module Appsetting
     ''' </summary>
     Public Const T0 As Single = 273.15!
     Public Const RS As Single = 1500.0!
-    ''' <summary>
-    ''' Same value as TPS_HI_UPPER, 4092.
-    ''' </summary>
-    Public Const Vmax As Single = 4092.0!
+    Public Const Vmax As Single = TPS_HI_UPPER
     Public Const RS_engineStop As Single = 0.0!
     Public Const TEMPERATURE_TYPE As String = "Oil"
     'for idel rpm
